@@ -15,7 +15,7 @@ dotnet build src/App.vbproj -nologo -v q
 service postgresql start >/dev/null
 su postgres -c "psql -q -tc \"SELECT 1 FROM pg_roles WHERE rolname = 'app'\"" | grep -q 1 ||
     su postgres -c "psql -q -c \"CREATE ROLE app LOGIN PASSWORD 'app'\" -c 'CREATE DATABASE app OWNER app'"
-PGPASSWORD=app psql -q -h 127.0.0.1 -U app app -f src/App_Data/schema.sql
+PGPASSWORD=app PGOPTIONS="--client-min-messages=warning" psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U app app -f src/App_Data/schema.sql
 
 mkdir -p host/run
 [ -f host/run/nginx.pid ] && nginx -p "$PWD/host/" -c nginx.conf -s stop 2>/dev/null || true
