@@ -23,7 +23,7 @@ pkill -f fastcgi-mono-server4 || true
 nohup fastcgi-mono-server4 --applications=/:"$PWD/src" --socket=tcp:127.0.0.1:9000 >host/run/mono.log 2>&1 &
 nginx -p "$PWD/host/" -c nginx.conf
 for i in $(seq 60); do
-    curl -s -o /dev/null http://127.0.0.1:8080/ && break
+    [ "$(curl -s -o /dev/null -w "%{http_code}" http://127.0.0.1:8080/)" = 401 ] && break
     sleep 1
 done
 echo "site: http://127.0.0.1:8080/admin/emailtemplates/addnotificationgroup.aspx"
