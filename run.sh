@@ -3,7 +3,6 @@
 # http://127.0.0.1:8080/. bash run.sh test: the same, then runs the tests.
 set -euo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
 
 if ! dpkg -s mono-devel mono-fastcgi-server4 nginx postgresql >/dev/null 2>&1; then
     apt-get update -qq
