@@ -8,15 +8,15 @@ Partial Class admin_emailtemplates_addnotificationgroup
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' Session, styling and role checks run on the first request only.
+        ' Session and role checks run on every request, postbacks included; styling on the first.
+        Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+
         If Not Page.IsPostBack Then
-            Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
-
             litHead.Text = Environment.NewLine & Common.ReturnCSSStyling()
-
-            ' only Security Administrators can view this page
-            If Not SecurityAdmin.QueryIfSecurityAdminRole("PS Email Notification Groups") Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
         End If
+
+        ' only Security Administrators can view this page or post it back
+        If Not SecurityAdmin.QueryIfSecurityAdminRole("PS Email Notification Groups") Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
 
     End Sub
 

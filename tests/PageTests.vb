@@ -34,16 +34,16 @@ Public Class PageTests
         Return client
     End Function
 
-    ' Opens the form, types the two fields and clicks the button, posting back the page's hidden fields.
-    Private Shared Function Submit(ByVal button As String, ByVal name As String, ByVal description As String) As HttpResponseMessage
-        Dim client As HttpClient = Browser(Admin)
-        Dim html As String = client.GetStringAsync(PageUrl).Result
+    ' Opens the form as the administrator, types the two fields and clicks the button as the given
+    ' account, posting back the page's hidden fields.
+    Private Shared Function Submit(ByVal account As String, ByVal button As String, ByVal name As String, ByVal description As String) As HttpResponseMessage
+        Dim html As String = Browser(Admin).GetStringAsync(PageUrl).Result
         Dim fields As New Dictionary(Of String, String) From {{"NotificationGroup", name}, {"Description", description}}
         For Each m As Match In Regex.Matches(html, "<input type=""hidden"" name=""(\w+)"" id=""\w+"" value=""([^""]*)""")
             fields(m.Groups(1).Value) = HttpUtility.HtmlDecode(m.Groups(2).Value)
         Next
         fields("__EVENTTARGET") = button
-        Return client.PostAsync(PageUrl, New FormUrlEncodedContent(fields)).Result
+        Return Browser(account).PostAsync(PageUrl, New FormUrlEncodedContent(fields)).Result
     End Function
 
     <Fact>
@@ -67,12 +67,18 @@ Public Class PageTests
         Dim response As HttpResponseMessage = Browser("test-user").GetAsync(PageUrl).Result
         Assert.Equal(HttpStatusCode.Found, response.StatusCode)
         Assert.Equal("/error/nonsecurityadmin.aspx", response.Headers.Location.OriginalString)
+
+        ' A post of the form straight to Save is turned away too, and stores nothing.
+        Dim name As String = "Unauthorised " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        response = Submit("test-user", "SaveButton", name, "Not stored")
+        Assert.Equal("/error/nonsecurityadmin.aspx", response.Headers.Location.OriginalString)
+        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM NotificationGroups WHERE NotificationGroup = @Value", name))
     End Sub
 
     <Fact>
     Public Sub SaveStoresTheGroupAndReturnsToTheList()
         Dim name As String = "Group " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim response As HttpResponseMessage = Submit("SaveButton", name, "Description of " & name)
+        Dim response As HttpResponseMessage = Submit(Admin, "SaveButton", name, "Description of " & name)
         Assert.Equal(HttpStatusCode.Found, response.StatusCode)
         Assert.Equal("/admin/emailtemplates/notificationgroups.aspx", response.Headers.Location.OriginalString)
         Assert.Equal("Description of " & name, Execute("SELECT string_agg(Description, ',') FROM NotificationGroups WHERE NotificationGroup = @Value", name))
@@ -81,7 +87,7 @@ Public Class PageTests
     <Fact>
     Public Sub CancelStoresNothingAndReturnsToTheList()
         Dim name As String = "Cancelled " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim response As HttpResponseMessage = Submit("CancelButton", name, "Not stored")
+        Dim response As HttpResponseMessage = Submit(Admin, "CancelButton", name, "Not stored")
         Assert.Equal(HttpStatusCode.Found, response.StatusCode)
         Assert.Equal("/admin/emailtemplates/notificationgroups.aspx", response.Headers.Location.OriginalString)
         Assert.Equal(0L, Execute("SELECT COUNT(*) FROM NotificationGroups WHERE NotificationGroup = @Value", name))

@@ -5,7 +5,7 @@ Namespace Passwordstate
 
     Public Class Common
 
-        ' The session check on a page's first request: a new or timed out session takes the
+        ' The session check on each of a page's requests: a new or timed out session takes the
         ' signed-in account as its UserID.
         Public Shared Sub QuerySessionStatus(ByVal strPath As String)
             If HttpContext.Current.Session("UserID") Is Nothing Then
